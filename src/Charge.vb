@@ -1,0 +1,67 @@
+Public Class Charge
+
+
+    Private Sub lblTitle_Click(sender As Object, e As EventArgs) Handles lblTitle.Click
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Works only when exactly one box is empty; otherwise the label keeps its old text.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' The local named charge holds the current box text and current holds the charge box text;
+        ' the formulas below rely on that.
+        Dim charge As String = txtCurrent.Text()
+        Dim time As String = txtTime.Text()
+        Dim current As String = txtCharge.Text()
+
+
+        If String.IsNullOrEmpty(txtCharge.Text) AndAlso txtCurrent.Text.Length > 0 AndAlso txtTime.Text.Length > 0 Then
+            ' Text such as "-" or "1.2.3" passes the key filter but fails this conversion and
+            ' throws.
+            Dim t As Double = time
+            Dim q As Double = charge
+            Dim Charge1 As Double
+            ' For example, 2 A for 3 s gives 6 C.
+            Charge1 = (q * t)
+            lblVariable1.Text = String.Format("Charge: {0} C", Charge1)
+        ElseIf String.IsNullOrEmpty(txtTime.Text) AndAlso txtCharge.Text.Length > 0 AndAlso txtCurrent.Text.Length > 0 Then
+            Dim Charge1 As Double = current
+            Dim q As Double = charge
+            Dim t As Double
+            ' Dividing by zero yields Infinity or NaN, shown as is.
+            t = (Charge1 / q)
+            lblVariable1.Text = String.Format("Time: {0} s", t)
+        ElseIf String.IsNullOrEmpty(txtCurrent.Text) AndAlso txtTime.Text.Length > 0 AndAlso txtCharge.Text.Length > 0 Then
+            Dim Charge1 As Double = current
+            Dim t As Double = time
+            Dim q As Double
+            q = (Charge1 / t)
+            lblVariable1.Text = String.Format("Current: {0} A", q)
+        End If
+    End Sub
+
+    Private Sub Force_Calculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub txtCharge_TextChanged(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtCharge.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    End Sub
+
+    Private Sub txtTime_TextChanged(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtTime.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    End Sub
+
+    Private Sub txtCurrent_TextChanged(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtCurrent.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    End Sub
+End Class

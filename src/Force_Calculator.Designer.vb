@@ -1,0 +1,149 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class Force_Calculator
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.lblTitle = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtForce = New System.Windows.Forms.TextBox()
+        Me.txtMass = New System.Windows.Forms.TextBox()
+        Me.txtAcceleration = New System.Windows.Forms.TextBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.lblVariable1 = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'lblTitle
+        '
+        Me.lblTitle.AutoSize = True
+        Me.lblTitle.BackColor = System.Drawing.Color.FromArgb(CType(CType(112, Byte), Integer), CType(CType(144, Byte), Integer), CType(CType(112, Byte), Integer))
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 25.0!)
+        Me.lblTitle.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.lblTitle.Location = New System.Drawing.Point(-3, 0)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Padding = New System.Windows.Forms.Padding(0, 10, 2000, 20)
+        Me.lblTitle.Size = New System.Drawing.Size(2327, 78)
+        Me.lblTitle.TabIndex = 25
+        Me.lblTitle.Text = "Force Calculator"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 109)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(76, 17)
+        Me.Label1.TabIndex = 26
+        Me.Label1.Text = "Force (N): "
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 150)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(71, 17)
+        Me.Label2.TabIndex = 27
+        Me.Label2.Text = "Mass (g): "
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(12, 194)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(135, 17)
+        Me.Label3.TabIndex = 28
+        Me.Label3.Text = "Acceleration (m/s²): "
+        '
+        'txtForce
+        '
+        Me.txtForce.Location = New System.Drawing.Point(176, 109)
+        Me.txtForce.Name = "txtForce"
+        Me.txtForce.Size = New System.Drawing.Size(100, 22)
+        Me.txtForce.TabIndex = 29
+        '
+        'txtMass
+        '
+        Me.txtMass.Location = New System.Drawing.Point(176, 150)
+        Me.txtMass.Name = "txtMass"
+        Me.txtMass.Size = New System.Drawing.Size(100, 22)
+        Me.txtMass.TabIndex = 30
+        '
+        'txtAcceleration
+        '
+        Me.txtAcceleration.Location = New System.Drawing.Point(176, 189)
+        Me.txtAcceleration.Name = "txtAcceleration"
+        Me.txtAcceleration.Size = New System.Drawing.Size(100, 22)
+        Me.txtAcceleration.TabIndex = 31
+        '
+        'Button1
+        '
+        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!)
+        Me.Button1.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Button1.Location = New System.Drawing.Point(468, 165)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(191, 61)
+        Me.Button1.TabIndex = 32
+        Me.Button1.Text = "Calculate"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'lblVariable1
+        '
+        Me.lblVariable1.AutoSize = True
+        Me.lblVariable1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!)
+        Me.lblVariable1.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.lblVariable1.Location = New System.Drawing.Point(26, 273)
+        Me.lblVariable1.Name = "lblVariable1"
+        Me.lblVariable1.Size = New System.Drawing.Size(0, 29)
+        Me.lblVariable1.TabIndex = 33
+        '
+        'Force_Calculator
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(206, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(189, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(732, 432)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.lblVariable1)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.txtAcceleration)
+        Me.Controls.Add(Me.txtMass)
+        Me.Controls.Add(Me.txtForce)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblTitle)
+        Me.Name = "Force_Calculator"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents lblTitle As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents txtForce As TextBox
+    Friend WithEvents txtMass As TextBox
+    Friend WithEvents txtAcceleration As TextBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents lblVariable1 As Label
+End Class

@@ -1,0 +1,84 @@
+Public Class Force_Calculator
+    Private Sub lblTitle_Click(sender As Object, e As EventArgs) Handles lblTitle.Click
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Solves F = m·a for whichever single box is empty, e.g. mass 2 and acceleration 3 give 6. If
+    ''' no box or more than one box is empty, the result label stays unchanged.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim force As String = txtForce.Text
+        Dim mass As String = txtMass.Text
+        Dim accel As String = txtAcceleration.Text
+
+        Dim result, one, two As Double
+
+        ' A box holding only spaces counts as filled.
+        If String.IsNullOrEmpty(txtForce.Text) AndAlso txtMass.Text.Length > 0 AndAlso txtAcceleration.Text.Length > 0 Then
+            ' Text converts to Double by the current culture, and text that is not a number throws
+            ' InvalidCastException.
+            two = accel
+            one = mass
+
+            result = one * two
+
+            lblVariable1.Text = String.Format("Force: {0} N", result)
+        ElseIf String.IsNullOrEmpty(txtMass.Text) AndAlso txtForce.Text.Length > 0 AndAlso txtAcceleration.Text.Length > 0 Then
+            result = force
+            two = accel
+
+            ' Double division by zero gives Infinity or NaN rather than an exception.
+            one = result / two
+
+            lblVariable1.Text = String.Format("Mass: {0} g", one)
+        ElseIf String.IsNullOrEmpty(txtAcceleration.Text) AndAlso txtForce.Text.Length > 0 AndAlso txtMass.Text.Length > 0 Then
+            result = force
+            one = mass
+
+            two = result / one
+
+            lblVariable1.Text = String.Format("Acceleration: {0} m/s²", two)
+
+        End If
+
+    End Sub
+
+    Private Sub Force_Calculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress, txtForce.TextChanged
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    End Sub
+
+    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress, txtMass.TextChanged
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+
+    End Sub
+
+    Private Sub txtAcceleration_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress, txtAcceleration.TextChanged
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+
+    End Sub
+
+    Private Sub txtForce_TextChanged(sender As Object, e As EventArgs) Handles txtForce.TextChanged
+
+    End Sub
+
+    Private Sub txtMass_TextChanged(sender As Object, e As EventArgs) Handles txtMass.TextChanged
+
+    End Sub
+
+    Private Sub txtAcceleration_TextChanged(sender As Object, e As EventArgs)
+
+    End Sub
+End Class
