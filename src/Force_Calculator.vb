@@ -56,17 +56,17 @@ Public Class Force_Calculator
 
     End Sub
 
-    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress, txtForce.TextChanged
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress, txtMass.TextChanged
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtAcceleration_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress, txtAcceleration.TextChanged
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+    Private Sub txtAcceleration_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 

@@ -62,22 +62,22 @@ Public Class GravitationalPotential
     End Sub
 
     ''' <summary>
-    ''' Setting Handled to True discards the keystroke, so only typed digits, points and minus signs
-    ''' reach the box. The three handlers below apply the same rule.
+    ''' Setting Handled to True discards the keystroke, so only typed digits, points, minus signs and
+    ''' control keys such as Backspace reach the box. The three handlers below apply the same rule.
     ''' </summary>
     Private Sub txtPotentialEnergy_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtPotentialEnergy.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub txtGravFieldStrength_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtGravFieldStrength.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub txtHeight_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtHeight.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

@@ -37,7 +37,7 @@ Public Class IdealGasLaw
             ' The parentheses make R * T the divisor. For example, 101325 Pa, 0.0224 m³ and 273.15
             ' K give 2269.68 / 2271.05, about 0.9994 mol.
             moleNum = pressureNum * volumeNum / (R * tempNum)
-            lblVariable1.Text = $"Moles of Element: {moleNum} J/K⋅mol"
+            lblVariable1.Text = $"Moles of Element: {moleNum} mol"
         ElseIf String.IsNullOrEmpty(txtPressure.Text) AndAlso txtVolume.Text.Length > 0 AndAlso txtMoles.Text.Length > 0 AndAlso txtTemperature.Text.Length > 0 Then
             'if pressure is empty, do moles*R*temp/volume = pressure
             volumeNum = CDbl(volume)

@@ -220,24 +220,24 @@ Public Class Kinematic_Equation_Calculator
             lblVariable1.Text = $"Initial Velocity: {initialVelocity} m/s"
             lblVariable2.Text = $"Time: {time} s"
 
-            ' 10th Combination: Final Velocity & Time
-        ElseIf String.IsNullOrEmpty(txtFinalVelocity.Text) AndAlso
+            ' 10th Combination: Displacement & Time
+        ElseIf String.IsNullOrEmpty(txtDisplacement.Text) AndAlso
         String.IsNullOrEmpty(txtTime.Text) AndAlso
         txtInitialVelocity.Text.Length > 0 AndAlso
         txtAcceleration.Text.Length > 0 AndAlso
-        txtDisplacement.Text.Length > 0 Then
+        txtFinalVelocity.Text.Length > 0 Then
 
-            displacement = CDbl(displacementStr)
             initialVelocity = CDbl(InitialVelocityStr)
+            finalVelocity = CDbl(FinalVelocityStr)
             acceleration = CDbl(accelerationStr)
-
-            ' Final Velocity Equation: Sqrt((initial velo^2) + (2(acceleration * displacement)))
-            finalVelocity = Math.Sqrt((initialVelocity ^ 2) + (2 * (acceleration * displacement)))
 
             ' Time Equation: (final velo - initial velo )/ acceleration
             time = (finalVelocity - initialVelocity) / acceleration
 
-            lblVariable1.Text = $"Final Velocity: {finalVelocity} m/s"
+            ' Displacement Equation: 0.5 * (final velo + initial velo) * time
+            displacement = 0.5 * (finalVelocity + initialVelocity) * time
+
+            lblVariable1.Text = $"Displacement: {displacement} m"
             lblVariable2.Text = $"Time: {time} s"
 
         End If
