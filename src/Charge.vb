@@ -22,11 +22,13 @@ Public Class Charge
         Dim charge As String = txtCurrent.Text()
         Dim time As String = txtTime.Text()
         Dim current As String = txtCharge.Text()
+        If Not {charge, time, current}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
 
         If String.IsNullOrEmpty(txtCharge.Text) AndAlso txtCurrent.Text.Length > 0 AndAlso txtTime.Text.Length > 0 Then
-            ' Text such as "-" or "1.2.3" passes the key filter but fails this conversion and
-            ' throws.
             Dim t As Double = time
             Dim q As Double = charge
             Dim Charge1 As Double

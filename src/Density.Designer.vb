@@ -91,7 +91,7 @@ Partial Class Density
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(71, 17)
         Me.Label2.TabIndex = 36
-        Me.Label2.Text = "Mass (g): "
+        Me.Label2.Text = "Mass (kg): "
         '
         'Label1
         '

@@ -21,10 +21,14 @@ Public Class Density
         vol = txtVolume.Text
         ms = txtMass.Text
         den = txtDensity.Text
+        If Not {vol, ms, den}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
         ' Exactly one field must be empty to get a result; with none or several empty, nothing
         ' runs and lblVariable1 keeps its previous text.
         If String.IsNullOrEmpty(txtDensity.Text) AndAlso txtMass.Text.Length > 0 AndAlso txtVolume.Text.Length > 0 Then
-            ' Each filled field must convert to Double under the current culture, or CType throws.
+            ' Each filled field converts to Double under the current culture.
             volumeResult = CType(vol, Double)
             massResult = CType(ms, Double)
             ' Double division: mass 10 and volume 2 give 5; a zero volume gives Infinity or NaN

@@ -19,6 +19,10 @@ Public Class Energy
         Dim strEnergy As String = txtEnergy.Text
         Dim strVoltage As String = txtVoltage.Text
         Dim strCharge As String = txtCharge.Text
+        If Not {strEnergy, strVoltage, strCharge}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         ' Initialize variables
         Dim energy As Double
@@ -29,8 +33,6 @@ Public Class Energy
 
             ' Energy calculation (E = VQ)
             voltage = CDbl(strVoltage)
-            ' CDbl throws on text the key filter still lets through, such as a lone "-", "." or
-            ' "1.2.3".
             charge = CDbl(strCharge)
             energy = voltage * charge
             lblVariable1.Text = String.Format("Energy: {0} J", energy)

@@ -62,7 +62,7 @@ Partial Class Force_Calculator
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(71, 17)
         Me.Label2.TabIndex = 27
-        Me.Label2.Text = "Mass (g): "
+        Me.Label2.Text = "Mass (kg): "
         '
         'Label3
         '

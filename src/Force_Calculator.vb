@@ -19,13 +19,16 @@ Public Class Force_Calculator
         Dim force As String = txtForce.Text
         Dim mass As String = txtMass.Text
         Dim accel As String = txtAcceleration.Text
+        If Not {force, mass, accel}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         Dim result, one, two As Double
 
         ' A box holding only spaces counts as filled.
         If String.IsNullOrEmpty(txtForce.Text) AndAlso txtMass.Text.Length > 0 AndAlso txtAcceleration.Text.Length > 0 Then
-            ' Text converts to Double by the current culture, and text that is not a number throws
-            ' InvalidCastException.
+            ' Text converts to Double by the current culture.
             two = accel
             one = mass
 
@@ -39,7 +42,7 @@ Public Class Force_Calculator
             ' Double division by zero gives Infinity or NaN rather than an exception.
             one = result / two
 
-            lblVariable1.Text = String.Format("Mass: {0} g", one)
+            lblVariable1.Text = String.Format("Mass: {0} kg", one)
         ElseIf String.IsNullOrEmpty(txtAcceleration.Text) AndAlso txtForce.Text.Length > 0 AndAlso txtMass.Text.Length > 0 Then
             result = force
             one = mass

@@ -20,6 +20,10 @@ Public Class GravitationalPotential
         Dim heightString As String = txtHeight.Text
         Dim massString As String = txtMass.Text
         Dim potentialEnergyString As String = txtPotentialEnergy.Text
+        If Not {gravFieldStrengthString, heightString, massString, potentialEnergyString}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         Dim height As Double
         Dim mass As Double

@@ -18,14 +18,16 @@ Public Class HookesLaw
         Dim stretch As String = txtSpringStretchCompress.Text
         Dim constant As String = txtSpringConstant.Text
         Dim force As String = txtSpringForce.Text
+        If Not {stretch, constant, force}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
 
         ' Exactly one box must be empty; with all three filled or two empty no branch runs and the
         ' label keeps its last result.
         If String.IsNullOrEmpty(txtSpringStretchCompress.Text) And txtSpringConstant.Text.Length > 0 _
     And txtSpringForce.Text.Length > 0 Then
-            ' The implicit String to Double conversion throws InvalidCastException on text such as
-            ' "-" or "1.2.3", which the key filter still lets through.
             Dim nConstant As Double = constant
             Dim nForce As Double = force
             ' Hooke's law F = -kx solved for x, e.g. 10 N with 5 N/m gives -2 m. A zero constant

@@ -23,6 +23,10 @@ Public Class IdealGasLaw
         Dim volume As String = txtVolume.Text
         Dim pressure As String = txtPressure.Text
         Dim temp As String = txtTemperature.Text
+        If Not {moles, volume, pressure, temp}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         ' R is assigned in each branch, always 8.3143, matching the value shown on Label5.
         Dim pressureNum, volumeNum, moleNum, tempNum, R As Double
@@ -74,7 +78,7 @@ Public Class IdealGasLaw
 
     ''' <summary>
     ''' Only keystrokes are filtered, so pasted text or a misplaced "-" or second "." still reaches
-    ''' CDbl, which then throws.
+    ''' Button1_Click, which shows "Not a valid number" for it.
     ''' </summary>
     Private Sub txtPressure_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtPressure.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))

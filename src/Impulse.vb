@@ -23,10 +23,12 @@ Public Class Impulse
         timeText = txtTime.Text
         forceText = txtForce.Text
         impulseText = txtImpulse.Text
+        If Not {timeText, forceText, impulseText}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         If String.IsNullOrEmpty(txtImpulse.Text) AndAlso txtForce.Text.Length > 0 AndAlso txtTime.Text.Length > 0 Then
-            ' CType throws InvalidCastException on text like "1.2.3" or "-", which the key filter
-            ' still allows.
             force = CType(forceText, Double)
             time = CType(timeText, Double)
 

@@ -100,7 +100,7 @@ Partial Class Impulse_Momentum
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(71, 17)
         Me.Label3.TabIndex = 58
-        Me.Label3.Text = "Mass (g): "
+        Me.Label3.Text = "Mass (kg): "
         '
         'Label2
         '

@@ -25,6 +25,10 @@ Public Class Impulse_Momentum
         Dim force As String = txtForce.Text
         Dim mass As String = txtMass.Text
         Dim velocityChange As String = txtVelocityChange.Text
+        If Not {time, force, mass, velocityChange}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
         Dim f As Double
         Dim t As Double
         Dim m As Double
@@ -47,7 +51,7 @@ Public Class Impulse_Momentum
 
             m = (f * t) / v
 
-            lblVariable1.Text = String.Format("Mass: {0} g", m)
+            lblVariable1.Text = String.Format("Mass: {0} kg", m)
         ElseIf String.IsNullOrEmpty(txtForce.Text) AndAlso txtMass.Text.Length > 0 AndAlso txtTime.Text.Length > 0 AndAlso txtVelocityChange.Text.Length > 0 Then
             m = CDbl(mass)
             t = CDbl(time)

@@ -32,6 +32,11 @@ Public Class Kinematic_Equation_Calculator
         Dim FinalVelocityStr = txtFinalVelocity.Text
         Dim accelerationStr = txtAcceleration.Text
         Dim timeStr = txtTime.Text
+        If Not {displacementStr, InitialVelocityStr, FinalVelocityStr, accelerationStr, timeStr}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            lblVariable2.Text = ""
+            Return
+        End If
 
         Dim displacement As Double, initialVelocity As Double, finalVelocity As Double, acceleration As Double, time As Double
 
@@ -42,8 +47,6 @@ Public Class Kinematic_Equation_Calculator
        txtAcceleration.Text.Length > 0 AndAlso
        txtTime.Text.Length > 0 Then
 
-            ' CDbl throws InvalidCastException on text the key filter still lets through, such as
-            ' "-", "." or "1.2.3", and nothing here catches it.
             initialVelocity = CDbl(InitialVelocityStr)
             acceleration = CDbl(accelerationStr)
             time = CDbl(timeStr)

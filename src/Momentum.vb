@@ -21,6 +21,10 @@ Public Class Momentum
         Dim momentumValue As String = txtMomentum.Text
         Dim massValue As String = txtMass.Text
         Dim velocityValue As String = txtVelocity.Text
+        If Not {momentumValue, massValue, velocityValue}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
         If (String.IsNullOrEmpty(txtMomentum.Text)) AndAlso txtMass.Text.Length > 0 AndAlso txtVelocity.Text.Length > 0 Then
 
             Dim mass As Double = CDbl(massValue)

@@ -20,13 +20,16 @@ Public Class Voltage_Power
         Dim currentText As String = txtCurrent.Text
         Dim powerText As String = txtPower.Text
         Dim voltageText As String = txtVoltage.Text
+        If Not {currentText, powerText, voltageText}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         Dim current As Double
         Dim power As Double
         Dim voltage As Double
 
         If String.IsNullOrEmpty(txtCurrent.Text) AndAlso txtPower.Text.Length > 0 AndAlso txtVoltage.Text.Length > 0 Then
-            ' CDbl throws on text such as "-", "." or "1.2.3", which the key filter still accepts.
             power = CDbl(powerText)
             voltage = CDbl(voltageText)
 

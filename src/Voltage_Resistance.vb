@@ -19,6 +19,10 @@ Public Class Voltage_Resistance
         Dim current As String = txtCurrent.Text
         Dim resistance As String = txtResistance.Text
         Dim voltage As String = txtVoltage.Text
+        If Not {current, resistance, voltage}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         If String.IsNullOrEmpty(txtCurrent.Text) AndAlso txtResistance.Text.Length > 0 AndAlso txtVoltage.Text.Length > 0 Then
             Dim r As Double = CDbl(resistance)

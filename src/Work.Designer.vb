@@ -100,7 +100,7 @@ Partial Class Work
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(84, 17)
         Me.Label1.TabIndex = 53
-        Me.Label1.Text = "Work (N⋅s): "
+        Me.Label1.Text = "Work (J): "
         '
         'lblTitle
         '

@@ -20,6 +20,10 @@ Public Class Work
         Dim workText As String = txtWork.Text
         Dim forceText As String = txtForce.Text
         Dim displacementText As String = txtDisplacement.Text
+        If Not {workText, forceText, displacementText}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+            lblVariable1.Text = "Not a valid number"
+            Return
+        End If
 
         Dim workValue, forceValue, displacementValue As Double
 
@@ -27,9 +31,9 @@ Public Class Work
             ' Calculate for work
             forceValue = CDbl(forceText)
             displacementValue = CDbl(displacementText)
-            ' Force 5 and displacement 2 give "Work: 10 N⋅s".
+            ' Force 5 and displacement 2 give "Work: 10 J".
             workValue = forceValue * displacementValue
-            lblVariable1.Text = $"Work: {workValue} N⋅s"
+            lblVariable1.Text = $"Work: {workValue} J"
 
         ElseIf String.IsNullOrEmpty(txtDisplacement.Text) AndAlso txtWork.Text.Length > 0 AndAlso txtForce.Text.Length > 0 Then
             ' Calculate for displacement

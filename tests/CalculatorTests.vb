@@ -46,7 +46,7 @@ Public Class CalculatorTests
 
     <Theory>
     <InlineData("", "2", "3", "Force: 6 N")>
-    <InlineData("6", "", "3", "Mass: 2 g")>
+    <InlineData("6", "", "3", "Mass: 2 kg")>
     <InlineData("6", "2", "", "Acceleration: 3 m/s²")>
     Public Sub Force(force As String, mass As String, acceleration As String, expected As String)
         Using form As New Force_Calculator()
@@ -98,7 +98,7 @@ Public Class CalculatorTests
 
     <Theory>
     <InlineData("10", "", "4", "5", "Time Elapsed: 2 s")>
-    <InlineData("10", "2", "", "5", "Mass: 4 g")>
+    <InlineData("10", "2", "", "5", "Mass: 4 kg")>
     <InlineData("", "2", "4", "5", "Force: 10 N")>
     <InlineData("10", "2", "4", "", "Velocity Change: 5 m/s")>
     Public Sub ImpulseMomentum(force As String, time As String, mass As String, velocityChange As String, expected As String)
@@ -156,7 +156,7 @@ Public Class CalculatorTests
     End Sub
 
     <Theory>
-    <InlineData("", "5", "2", "Work: 10 N⋅s")>
+    <InlineData("", "5", "2", "Work: 10 J")>
     <InlineData("10", "", "2", "Force: 5 N")>
     <InlineData("10", "5", "", "Displacement: 2 m")>
     Public Sub Work(work As String, force As String, displacement As String, expected As String)

@@ -52,6 +52,28 @@ Public Class MainMenuTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Calculate_reports_a_filled_box_that_is_not_a_number_instead_of_throwing()
+        Using menu As New Main_Menu()
+            For Each calculator In EachCalculator(menu)
+                Dim boxes = calculator.Controls.OfType(Of TextBox)().ToArray()
+                ' The kinematic form solves for two empty boxes, the others for one: those after the bad one.
+                Dim empties = If(boxes.Length = 5, 2, 1)
+                Dim second = calculator.Controls("lblVariable2")
+                For bad = 0 To boxes.Length - 1
+                    For i = 0 To boxes.Length - 1
+                        Dim after = (i - bad + boxes.Length) Mod boxes.Length
+                        boxes(i).Text = If(after = 0, "-", If(after <= empties, "", "1"))
+                    Next
+                    If second IsNot Nothing Then second.Text = "a stale result"
+                    CType(calculator.Controls("Button1"), Button).PerformClick()
+                    Assert.True(calculator.Controls("lblVariable1").Text = "Not a valid number", calculator.Name & " box " & bad)
+                    Assert.True(second Is Nothing OrElse second.Text = "", calculator.Name & " keeps a stale second result")
+                Next
+            Next
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("a"c, True)>
     <InlineData("7"c, False)>
