@@ -55,15 +55,15 @@ Public Class Charge
 
     End Sub
 
-    Private Sub txtCharge_TextChanged(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtCharge.KeyPress
+    Private Sub txtCharge_KeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtCharge.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtTime_TextChanged(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtTime.KeyPress
+    Private Sub txtTime_KeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtTime.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtCurrent_TextChanged(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtCurrent.KeyPress
+    Private Sub txtCurrent_KeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles txtCurrent.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

@@ -49,17 +49,17 @@ Public Class Density
         End If
     End Sub
 
-    Private Sub txtVolume_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtVolume.KeyPress
+    Private Sub txtVolume_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVolume.KeyPress
         ' Char.IsControl keeps Backspace and Ctrl shortcuts working. Each keystroke is checked
         ' alone, so several '.' or '-' can still be typed.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
+    Private Sub txtMass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtDensity_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtDensity.KeyPress
+    Private Sub txtDensity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDensity.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 

@@ -59,16 +59,16 @@ Public Class Force_Calculator
 
     End Sub
 
-    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
+    Private Sub txtForce_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
+    Private Sub txtMass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtAcceleration_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress
+    Private Sub txtAcceleration_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub

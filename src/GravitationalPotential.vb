@@ -69,19 +69,19 @@ Public Class GravitationalPotential
     ''' Setting Handled to True discards the keystroke, so only typed digits, points, minus signs and
     ''' control keys such as Backspace reach the box. The three handlers below apply the same rule.
     ''' </summary>
-    Private Sub txtPotentialEnergy_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtPotentialEnergy.KeyPress
+    Private Sub txtPotentialEnergy_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPotentialEnergy.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
+    Private Sub txtMass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtGravFieldStrength_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtGravFieldStrength.KeyPress
+    Private Sub txtGravFieldStrength_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtGravFieldStrength.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtHeight_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtHeight.KeyPress
+    Private Sub txtHeight_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtHeight.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

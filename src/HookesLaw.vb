@@ -54,19 +54,19 @@ Public Class HookesLaw
         End If
 
     End Sub
-    Private Sub txtSpringForce_TextChanged(sender As Object, e As KeyPressEventArgs) _
+    Private Sub txtSpringForce_KeyPress(sender As Object, e As KeyPressEventArgs) _
           Handles txtSpringForce.KeyPress
         ' Setting Handled drops the key; control characters such as Backspace stay allowed. Pasted
         ' text is not checked here.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtSpringConstant_TextChanged(sender As Object, e As KeyPressEventArgs) _
+    Private Sub txtSpringConstant_KeyPress(sender As Object, e As KeyPressEventArgs) _
           Handles txtSpringConstant.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtSpringStretchCompress_TextChanged(sender As Object, e As KeyPressEventArgs) _
+    Private Sub txtSpringStretchCompress_KeyPress(sender As Object, e As KeyPressEventArgs) _
           Handles txtSpringStretchCompress.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub

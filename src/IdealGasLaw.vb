@@ -80,19 +80,19 @@ Public Class IdealGasLaw
     ''' Only keystrokes are filtered, so pasted text or a misplaced "-" or second "." still reaches
     ''' Button1_Click, which shows "Not a valid number" for it.
     ''' </summary>
-    Private Sub txtPressure_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtPressure.KeyPress
+    Private Sub txtPressure_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPressure.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtVolume_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtVolume.KeyPress
+    Private Sub txtVolume_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVolume.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtMoles_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMoles.KeyPress
+    Private Sub txtMoles_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMoles.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtTemperature_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtTemperature.KeyPress
+    Private Sub txtTemperature_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTemperature.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

@@ -62,19 +62,19 @@ Public Class Impulse
     ''' <summary>
     ''' Setting Handled to True drops the key, so only digits, '.', '-' and control keys pass.
     ''' </summary>
-    Private Sub txtImpulse_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtImpulse.KeyPress
+    Private Sub txtImpulse_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtImpulse.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) _
                   Or e.KeyChar = "." _
                   Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
+    Private Sub txtForce_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) _
                   Or e.KeyChar = "." _
                   Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtTime_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtTime.KeyPress
+    Private Sub txtTime_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTime.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) _
                   Or e.KeyChar = "." _
                   Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))

@@ -73,23 +73,23 @@ Public Class Impulse_Momentum
     End Sub
 
     ''' <summary>
-    ''' Runs on KeyPress despite its name. Setting Handled drops the keystroke, and control
-    ''' characters pass so Backspace and Ctrl shortcuts keep working.
+    ''' Setting Handled drops the keystroke, and control characters pass so Backspace and Ctrl
+    ''' shortcuts keep working.
     ''' </summary>
-    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
+    Private Sub txtForce_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtTime_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtTime.KeyPress
+    Private Sub txtTime_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTime.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
+    Private Sub txtMass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtVelocityChange_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtVelocityChange.KeyPress
+    Private Sub txtVelocityChange_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVelocityChange.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

@@ -270,31 +270,30 @@ Public Class Kinematic_Equation_Calculator
 
     End Sub
 
-    Private Sub txtDisplacement_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtDisplacement.KeyPress
-        ' Bound to KeyPress despite the method name. Setting Handled drops the key. Control
-        ' characters pass so Backspace and clipboard shortcuts still work. Each key is checked
-        ' alone, so the count and position of "." and "-" are not limited, and pasted text is not
-        ' filtered.
+    Private Sub txtDisplacement_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDisplacement.KeyPress
+        ' Setting Handled drops the key. Control characters pass so Backspace and clipboard
+        ' shortcuts still work. Each key is checked alone, so the count and position of "." and
+        ' "-" are not limited, and pasted text is not filtered.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtInitialVelocity_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtInitialVelocity.KeyPress
+    Private Sub txtInitialVelocity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtInitialVelocity.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtFinalVelocity_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtFinalVelocity.KeyPress
+    Private Sub txtFinalVelocity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFinalVelocity.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtAcceleration_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress
+    Private Sub txtAcceleration_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAcceleration.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub
 
-    Private Sub txtTime_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtTime.KeyPress
+    Private Sub txtTime_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTime.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
 
     End Sub

@@ -61,16 +61,16 @@ Public Class Momentum
 
     End Sub
 
-    Private Sub txtMomentum_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMomentum.KeyPress
+    Private Sub txtMomentum_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMomentum.KeyPress
         ' Setting Handled drops the key; Char.IsControl lets Backspace through.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtMass_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
+    Private Sub txtMass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMass.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtVelocity_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtVelocity.KeyPress
+    Private Sub txtVelocity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVelocity.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 

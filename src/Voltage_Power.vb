@@ -63,16 +63,16 @@ Public Class Voltage_Power
 
     End Sub
 
-    Private Sub txtVoltage_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtVoltage.KeyPress
+    Private Sub txtVoltage_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVoltage.KeyPress
         ' Char.IsControl keeps Backspace working; pasted text is not filtered.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtPower_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtPower.KeyPress
+    Private Sub txtPower_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPower.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtCurrent_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtCurrent.KeyPress
+    Private Sub txtCurrent_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCurrent.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

@@ -50,16 +50,16 @@ Public Class Voltage_Resistance
         End If
     End Sub
 
-    Private Sub txtVoltage_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtVoltage.KeyPress
+    Private Sub txtVoltage_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVoltage.KeyPress
         ' Setting Handled drops the key; control characters pass so Backspace still edits.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtResistance_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtResistance.KeyPress
+    Private Sub txtResistance_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtResistance.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtCurrent_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtCurrent.KeyPress
+    Private Sub txtCurrent_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCurrent.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class

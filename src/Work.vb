@@ -58,17 +58,17 @@ Public Class Work
 
     End Sub
 
-    Private Sub txtWork_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtWork.KeyPress
+    Private Sub txtWork_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtWork.KeyPress
         ' Setting Handled drops the key. Control characters stay allowed so Backspace keeps
         ' working.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtDisplacement_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtDisplacement.KeyPress
+    Private Sub txtDisplacement_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDisplacement.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
-    Private Sub txtForce_TextChanged(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
+    Private Sub txtForce_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtForce.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class
