@@ -51,7 +51,7 @@ Public Class Charge
         End If
     End Sub
 
-    Private Sub Force_Calculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Charge_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

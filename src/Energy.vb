@@ -58,7 +58,7 @@ Public Class Energy
         End If
     End Sub
 
-    Private Sub Force_Calculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Energy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

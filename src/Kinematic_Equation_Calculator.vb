@@ -1,6 +1,6 @@
 Public Class Kinematic_Equation_Calculator
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles lblDisplacement.Click
+    Private Sub lblDisplacement_Click(sender As Object, e As EventArgs) Handles lblDisplacement.Click
 
     End Sub
 
