@@ -17,12 +17,10 @@ Public Class Charge
     ''' Works only when exactly one box is empty; otherwise the label keeps its old text.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The local named charge holds the current box text and current holds the charge box text;
-        ' the formulas below rely on that.
-        Dim charge As String = txtCurrent.Text()
+        Dim current As String = txtCurrent.Text()
         Dim time As String = txtTime.Text()
-        Dim current As String = txtCharge.Text()
-        If Not {charge, time, current}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
+        Dim charge As String = txtCharge.Text()
+        If Not {current, time, charge}.All(Function(s) s.Length = 0 OrElse IsNumeric(s)) Then
             lblVariable1.Text = "Not a valid number"
             Return
         End If
@@ -30,24 +28,24 @@ Public Class Charge
 
         If String.IsNullOrEmpty(txtCharge.Text) AndAlso txtCurrent.Text.Length > 0 AndAlso txtTime.Text.Length > 0 Then
             Dim t As Double = time
-            Dim q As Double = charge
+            Dim i As Double = current
             Dim Charge1 As Double
             ' For example, 2 A for 3 s gives 6 C.
-            Charge1 = (q * t)
+            Charge1 = (i * t)
             lblVariable1.Text = String.Format("Charge: {0} C", Charge1)
         ElseIf String.IsNullOrEmpty(txtTime.Text) AndAlso txtCharge.Text.Length > 0 AndAlso txtCurrent.Text.Length > 0 Then
-            Dim Charge1 As Double = current
-            Dim q As Double = charge
+            Dim Charge1 As Double = charge
+            Dim i As Double = current
             Dim t As Double
             ' Dividing by zero yields Infinity or NaN, shown as is.
-            t = (Charge1 / q)
+            t = (Charge1 / i)
             lblVariable1.Text = String.Format("Time: {0} s", t)
         ElseIf String.IsNullOrEmpty(txtCurrent.Text) AndAlso txtTime.Text.Length > 0 AndAlso txtCharge.Text.Length > 0 Then
-            Dim Charge1 As Double = current
+            Dim Charge1 As Double = charge
             Dim t As Double = time
-            Dim q As Double
-            q = (Charge1 / t)
-            lblVariable1.Text = String.Format("Current: {0} A", q)
+            Dim i As Double
+            i = (Charge1 / t)
+            lblVariable1.Text = String.Format("Current: {0} A", i)
         End If
     End Sub
 

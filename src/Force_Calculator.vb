@@ -24,32 +24,32 @@ Public Class Force_Calculator
             Return
         End If
 
-        Dim result, one, two As Double
+        Dim forceValue, massValue, accelerationValue As Double
 
         ' A box holding only spaces counts as filled.
         If String.IsNullOrEmpty(txtForce.Text) AndAlso txtMass.Text.Length > 0 AndAlso txtAcceleration.Text.Length > 0 Then
             ' Text converts to Double by the current culture.
-            two = accel
-            one = mass
+            accelerationValue = accel
+            massValue = mass
 
-            result = one * two
+            forceValue = massValue * accelerationValue
 
-            lblVariable1.Text = String.Format("Force: {0} N", result)
+            lblVariable1.Text = String.Format("Force: {0} N", forceValue)
         ElseIf String.IsNullOrEmpty(txtMass.Text) AndAlso txtForce.Text.Length > 0 AndAlso txtAcceleration.Text.Length > 0 Then
-            result = force
-            two = accel
+            forceValue = force
+            accelerationValue = accel
 
             ' Double division by zero gives Infinity or NaN rather than an exception.
-            one = result / two
+            massValue = forceValue / accelerationValue
 
-            lblVariable1.Text = String.Format("Mass: {0} kg", one)
+            lblVariable1.Text = String.Format("Mass: {0} kg", massValue)
         ElseIf String.IsNullOrEmpty(txtAcceleration.Text) AndAlso txtForce.Text.Length > 0 AndAlso txtMass.Text.Length > 0 Then
-            result = force
-            one = mass
+            forceValue = force
+            massValue = mass
 
-            two = result / one
+            accelerationValue = forceValue / massValue
 
-            lblVariable1.Text = String.Format("Acceleration: {0} m/s²", two)
+            lblVariable1.Text = String.Format("Acceleration: {0} m/s²", accelerationValue)
 
         End If
 
