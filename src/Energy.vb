@@ -65,14 +65,14 @@ Public Class Energy
     Private Sub txtEnergy_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEnergy.KeyPress
         ' Handled drops the key; control characters such as Backspace and Ctrl+V pass, so pasted
         ' text is not filtered.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar.ToString() = "." Or e.KeyChar.ToString() = "-" Or Char.IsControl(e.KeyChar))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub txtVoltage_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVoltage.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar.ToString() = "." Or e.KeyChar.ToString() = "-" Or Char.IsControl(e.KeyChar))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 
     Private Sub txtCharge_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCharge.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar.ToString() = "." Or e.KeyChar.ToString() = "-" Or Char.IsControl(e.KeyChar))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-" Or Char.IsControl(e.KeyChar))
     End Sub
 End Class
